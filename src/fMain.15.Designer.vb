@@ -1,0 +1,50 @@
+Partial Class fMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox104 As System.Windows.Forms.TextBox
+    Friend WithEvents tb3PGAchieve As System.Windows.Forms.TextBox
+    Friend WithEvents tb2PGAchieve As System.Windows.Forms.TextBox
+    Friend WithEvents tb1PGAchieve As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox127 As System.Windows.Forms.TextBox
+    Friend WithEvents tb3PGAveS As System.Windows.Forms.TextBox
+    Friend WithEvents tb2PGAveS As System.Windows.Forms.TextBox
+    Friend WithEvents tb1PGAveS As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox131 As System.Windows.Forms.TextBox
+    Friend WithEvents tb3PGAve As System.Windows.Forms.TextBox
+    Friend WithEvents tb2PGAve As System.Windows.Forms.TextBox
+    Friend WithEvents tb1PGAve As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox139 As System.Windows.Forms.TextBox
+    Friend WithEvents tb3PAchieve As System.Windows.Forms.TextBox
+    Friend WithEvents tb2PAchieve As System.Windows.Forms.TextBox
+    Friend WithEvents tb1PAchieve As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox150 As System.Windows.Forms.TextBox
+    Friend WithEvents tb3PAveS As System.Windows.Forms.TextBox
+    Friend WithEvents tb2PAveS As System.Windows.Forms.TextBox
+    Friend WithEvents tb1PAveS As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox154 As System.Windows.Forms.TextBox
+    Friend WithEvents tb3PAve As System.Windows.Forms.TextBox
+    Friend WithEvents tb2PAve As System.Windows.Forms.TextBox
+    Friend WithEvents tb1PAve As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox158 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox162 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox163 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox164 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox165 As System.Windows.Forms.TextBox
+    Friend WithEvents dgcFormal As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgcNrStaff As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgcTrainingCourse As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgcTrainingAttended As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgcQuality As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents dgcProvider As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents dgcFSubject As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn16 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn17 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn39 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn44 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn45 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn46 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn47 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn48 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn49 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn50 As System.Windows.Forms.DataGridViewTextBoxColumn
+End Class
