@@ -9,7 +9,7 @@ Public Class Report
   ''' <summary>
   ''' Created in the Load handler, so it is Nothing until the form has loaded.
   ''' </summary>
-  Private rptSurvey As crMain1
+  Private rptSurvey As crMain
 
   ''' <summary>
   ''' Points one table of one subreport at the school's exported .mdb file. crRpt must match a
@@ -32,7 +32,7 @@ Public Class Report
   ''' is shown.
   ''' </summary>
   Private Sub frmReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-    rptSurvey = New crMain1
+    rptSurvey = New crMain
 
     Dim crTableLogOnInfo As New TableLogOnInfo()
     crTableLogOnInfo = rptSurvey.Database.Tables("tbl_GeneralInfo").LogOnInfo

@@ -1,7 +1,7 @@
 Partial Public Class fMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub fGenInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub fGenInfo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         iDataYear = fExportScreen.cbxYear.SelectedItem
         lProgressYear.Text = iDataYear
         tbDisciplineYear.Text = "School Discipline in " + lProgressYear.Text

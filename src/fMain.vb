@@ -90,5 +90,72 @@ Partial Public Class fMain
     Friend WithEvents TextBox284 As System.Windows.Forms.TextBox
     Friend WithEvents txtCPaUoR2_3_c_i As System.Windows.Forms.TextBox
     Friend WithEvents TextBox282 As System.Windows.Forms.TextBox
+    Friend WithEvents dgcActivity As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents dgcParticipation As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn51 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn52 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn53 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn54 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn55 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn56 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn57 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn58 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn59 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn60 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn61 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn62 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn63 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn64 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn65 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn66 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn67 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn68 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn69 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn70 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn71 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn72 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn73 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn74 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn75 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn76 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn77 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn78 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn79 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn80 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn81 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn82 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn83 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn84 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn85 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn86 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn87 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents TextBox110 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox128 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox129 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox130 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox132 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox133 As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrevYear1Pri As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrevYear2Pri As System.Windows.Forms.TextBox
+    Friend WithEvents txtPrevYear3Pri As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear1Gr1Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear1Gr2Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear1Gr3Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear1Gr4Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear1Gr5Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear2Gr1Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear2Gr2Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear2Gr3Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear2Gr4Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear2Gr5Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear3Gr1Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear3Gr2Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear3Gr3Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear3Gr4Mark As System.Windows.Forms.TextBox
+    Friend WithEvents txtYear3Gr5Mark As System.Windows.Forms.TextBox
+    Private components As System.ComponentModel.IContainer
+    Dim configurationAppSettings As New System.Configuration.AppSettingsReader
 #End Region 
 End Class

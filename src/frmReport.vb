@@ -2,15 +2,15 @@ Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.ReportSource
 Imports CrystalDecisions.Shared
 ''' <summary>
-''' Builds crMain1, binds its main table and every subreport to the year's data, sets the band
+''' Builds crMain, binds its main table and every subreport to the year's data, sets the band
 ''' section parameters and shows the result in the docked viewer.
 ''' </summary>
 Public Class frmReport
-    Private rptSurvey As crMain1
+    Private rptSurvey As crMain
 
     ''' <summary>
     ''' Points one table of one subreport at this year's exported Access file for the school. crRpt
-    ''' must match a subreport name inside crMain1 exactly, including suffixes such as " - 01". tbl
+    ''' must match a subreport name inside crMain exactly, including suffixes such as " - 01". tbl
     ''' must match a table name used by that subreport.
     ''' </summary>
     Private Sub SetConnectionInfo(ByVal crRpt As String, ByVal tbl As String)
@@ -25,7 +25,7 @@ Public Class frmReport
     End Sub
 
     Private Sub frmReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        rptSurvey = New crMain1
+        rptSurvey = New crMain
 
         ' --Organise the database connections
         Dim tliTableLogonInfo As TableLogOnInfo = New TableLogOnInfo
@@ -208,7 +208,7 @@ Public Class frmReport
         ParameterField.CurrentValues.Add(p1)
         ParameterFields.Add(ParameterField)
 
-        ' The good subjects, bad subjects and achievement subreports appear four times in crMain1:
+        ' The good subjects, bad subjects and achievement subreports appear four times in crMain:
         ' once without a suffix and once each with " - 01", " - 02" and " - 03". Every copy must
         ' be bound, and all copies share the same three tables.
         SetConnectionInfo("crGoodSubjects.rpt", "tbl_GoodSubjects")
