@@ -866,7 +866,7 @@ Label1:
             Dim Fields As String
 
             Dim Num As Short = 0
-            DoDelete("tbl_StaffComposition", "NatEMIS|DataYear", sPK & "|" & "2")
+            DoDelete("tbl_StaffComposition", "NatEMIS|DataYear|NumberTypeCD", sPK & "|" & "2")
             cmdFrom.Parameters.Clear()
             ' Count without GROUP BY always returns exactly one row, so each query replaces Num
             ' even when the count is 0.

@@ -984,6 +984,7 @@ Partial Class fMain
         InitializeComponentPart6()
         InitializeComponentPart7()
         InitializeComponentPart8()
+        InitializeComponentPart9()
     End Sub
 
 End Class
