@@ -24,7 +24,7 @@ CREATE TABLE tbl_GeneralInfo (
     EducReg TEXT,
     EducDist TEXT,
     EducCirc TEXT,
-    LevelCD TEXT,
+    LevelCD INTEGER,
     Municipality TEXT,
     CircuitManager TEXT,
     SectionCD TEXT,
@@ -89,12 +89,11 @@ CREATE TABLE tbl_ExtraMural (
 
 -- StaffTypeCD 1 educators, 2 other staff; EmploymentCD 1 paid by the state, 2 by the SGB;
 -- NumberTypeCD 1 expected, 2 actual.
--- DataYear and NumberTypeCD are text: the export's staff composition binds '2026|2' to DataYear
--- (its DoDelete) and '2|' to NumberTypeCD (its DoUpdate keys), which a number column refuses
--- with "Data type mismatch" and which then ends the whole export.
+-- NumberTypeCD is text: the export's staff composition looks its rows up (DoUpdate) with
+-- NumberTypeCD '2|', which a number column refuses with "Data type mismatch", ending the export.
 CREATE TABLE tbl_StaffComposition (
     NatEmis TEXT,
-    DataYear TEXT,
+    DataYear INTEGER,
     StaffTypeCD INTEGER,
     EmploymentCD INTEGER,
     NumberTypeCD TEXT,

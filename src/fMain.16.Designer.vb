@@ -646,7 +646,7 @@ Partial Class fMain
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.ReadOnly = True
         Me.TextBox15.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TextBox15.Size = New System.Drawing.Size(598, 19)
+        Me.TextBox15.Size = New System.Drawing.Size(578, 19)
         Me.TextBox15.TabIndex = 370
         Me.TextBox15.Text = "Number of incidents of misconduct"
         '
@@ -658,7 +658,7 @@ Partial Class fMain
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.ReadOnly = True
         Me.TextBox14.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TextBox14.Size = New System.Drawing.Size(598, 19)
+        Me.TextBox14.Size = New System.Drawing.Size(578, 19)
         Me.TextBox14.TabIndex = 371
         Me.TextBox14.Text = "Number of disciplinary actions taken"
         '
@@ -670,7 +670,7 @@ Partial Class fMain
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.ReadOnly = True
         Me.TextBox13.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TextBox13.Size = New System.Drawing.Size(598, 19)
+        Me.TextBox13.Size = New System.Drawing.Size(578, 19)
         Me.TextBox13.TabIndex = 372
         Me.TextBox13.Text = "Number of disciplinary hearings"
         '
@@ -682,7 +682,7 @@ Partial Class fMain
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.ReadOnly = True
         Me.TextBox12.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TextBox12.Size = New System.Drawing.Size(598, 19)
+        Me.TextBox12.Size = New System.Drawing.Size(578, 19)
         Me.TextBox12.TabIndex = 373
         Me.TextBox12.Text = "Number of suspensions"
         '
@@ -694,7 +694,7 @@ Partial Class fMain
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.ReadOnly = True
         Me.TextBox11.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TextBox11.Size = New System.Drawing.Size(598, 19)
+        Me.TextBox11.Size = New System.Drawing.Size(578, 19)
         Me.TextBox11.TabIndex = 374
         Me.TextBox11.Text = "Number of expulsions recommended"
         '
@@ -706,31 +706,31 @@ Partial Class fMain
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.ReadOnly = True
         Me.TextBox10.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TextBox10.Size = New System.Drawing.Size(598, 19)
+        Me.TextBox10.Size = New System.Drawing.Size(578, 19)
         Me.TextBox10.TabIndex = 375
         Me.TextBox10.Text = "Number of expulsions confirmed"
         '
         'tbIncidentsNr
         '
         Me.tbIncidentsNr.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tbIncidentsNr.Location = New System.Drawing.Point(603, 186)
+        Me.tbIncidentsNr.Location = New System.Drawing.Point(583, 186)
         Me.tbIncidentsNr.Margin = New System.Windows.Forms.Padding(2)
         Me.tbIncidentsNr.Name = "tbIncidentsNr"
         Me.tbIncidentsNr.ReadOnly = True
         Me.tbIncidentsNr.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.tbIncidentsNr.Size = New System.Drawing.Size(132, 19)
+        Me.tbIncidentsNr.Size = New System.Drawing.Size(130, 19)
         Me.tbIncidentsNr.TabIndex = 380
         Me.tbIncidentsNr.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'tbActionsNr
         '
         Me.tbActionsNr.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tbActionsNr.Location = New System.Drawing.Point(603, 205)
+        Me.tbActionsNr.Location = New System.Drawing.Point(583, 205)
         Me.tbActionsNr.Margin = New System.Windows.Forms.Padding(2)
         Me.tbActionsNr.Name = "tbActionsNr"
         Me.tbActionsNr.ReadOnly = True
         Me.tbActionsNr.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.tbActionsNr.Size = New System.Drawing.Size(132, 19)
+        Me.tbActionsNr.Size = New System.Drawing.Size(130, 19)
         Me.tbActionsNr.TabIndex = 381
         Me.tbActionsNr.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
@@ -738,11 +738,11 @@ Partial Class fMain
         '
         Me.tbHearingsNr.BackColor = System.Drawing.Color.Yellow
         Me.tbHearingsNr.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tbHearingsNr.Location = New System.Drawing.Point(603, 224)
+        Me.tbHearingsNr.Location = New System.Drawing.Point(583, 224)
         Me.tbHearingsNr.Margin = New System.Windows.Forms.Padding(2)
         Me.tbHearingsNr.Name = "tbHearingsNr"
         Me.tbHearingsNr.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.tbHearingsNr.Size = New System.Drawing.Size(132, 19)
+        Me.tbHearingsNr.Size = New System.Drawing.Size(130, 19)
         Me.tbHearingsNr.TabIndex = 382
         Me.tbHearingsNr.Text = "0"
         Me.tbHearingsNr.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -750,36 +750,36 @@ Partial Class fMain
         'tbSuspensionsNr
         '
         Me.tbSuspensionsNr.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tbSuspensionsNr.Location = New System.Drawing.Point(603, 243)
+        Me.tbSuspensionsNr.Location = New System.Drawing.Point(583, 243)
         Me.tbSuspensionsNr.Margin = New System.Windows.Forms.Padding(2)
         Me.tbSuspensionsNr.Name = "tbSuspensionsNr"
         Me.tbSuspensionsNr.ReadOnly = True
         Me.tbSuspensionsNr.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.tbSuspensionsNr.Size = New System.Drawing.Size(132, 19)
+        Me.tbSuspensionsNr.Size = New System.Drawing.Size(130, 19)
         Me.tbSuspensionsNr.TabIndex = 383
         Me.tbSuspensionsNr.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'tbExpulsionsRecNr
         '
         Me.tbExpulsionsRecNr.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tbExpulsionsRecNr.Location = New System.Drawing.Point(603, 262)
+        Me.tbExpulsionsRecNr.Location = New System.Drawing.Point(583, 262)
         Me.tbExpulsionsRecNr.Margin = New System.Windows.Forms.Padding(2)
         Me.tbExpulsionsRecNr.Name = "tbExpulsionsRecNr"
         Me.tbExpulsionsRecNr.ReadOnly = True
         Me.tbExpulsionsRecNr.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.tbExpulsionsRecNr.Size = New System.Drawing.Size(132, 19)
+        Me.tbExpulsionsRecNr.Size = New System.Drawing.Size(130, 19)
         Me.tbExpulsionsRecNr.TabIndex = 384
         Me.tbExpulsionsRecNr.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'tbExpulsionsConNr
         '
         Me.tbExpulsionsConNr.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.tbExpulsionsConNr.Location = New System.Drawing.Point(603, 281)
+        Me.tbExpulsionsConNr.Location = New System.Drawing.Point(583, 281)
         Me.tbExpulsionsConNr.Margin = New System.Windows.Forms.Padding(2)
         Me.tbExpulsionsConNr.Name = "tbExpulsionsConNr"
         Me.tbExpulsionsConNr.ReadOnly = True
         Me.tbExpulsionsConNr.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.tbExpulsionsConNr.Size = New System.Drawing.Size(132, 19)
+        Me.tbExpulsionsConNr.Size = New System.Drawing.Size(130, 19)
         Me.tbExpulsionsConNr.TabIndex = 385
         Me.tbExpulsionsConNr.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
@@ -791,19 +791,19 @@ Partial Class fMain
         Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.ReadOnly = True
         Me.TextBox9.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TextBox9.Size = New System.Drawing.Size(598, 19)
+        Me.TextBox9.Size = New System.Drawing.Size(578, 19)
         Me.TextBox9.TabIndex = 390
         Me.TextBox9.Text = "Description"
         '
         'TextBox8
         '
         Me.TextBox8.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.TextBox8.Location = New System.Drawing.Point(603, 167)
+        Me.TextBox8.Location = New System.Drawing.Point(583, 167)
         Me.TextBox8.Margin = New System.Windows.Forms.Padding(2)
         Me.TextBox8.Name = "TextBox8"
         Me.TextBox8.ReadOnly = True
         Me.TextBox8.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.TextBox8.Size = New System.Drawing.Size(132, 19)
+        Me.TextBox8.Size = New System.Drawing.Size(130, 19)
         Me.TextBox8.TabIndex = 391
         Me.TextBox8.Text = "Number"
         Me.TextBox8.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
@@ -937,7 +937,114 @@ Partial Class fMain
         Me.dgcFeeExemptNr.DefaultCellStyle = DataGridViewCellStyle7
         Me.dgcFeeExemptNr.HeaderText = "Fee exemptions"
         Me.dgcFeeExemptNr.Name = "dgcFeeExemptNr"
+        Me.dgcFeeExemptNr.ValueType = GetType(Integer)
         Me.dgcFeeExemptNr.Width = 115
+        '
+        'TextBox84
+        '
+        Me.TextBox84.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox84.Location = New System.Drawing.Point(4, 46)
+        Me.TextBox84.Margin = New System.Windows.Forms.Padding(2)
+        Me.TextBox84.Name = "TextBox84"
+        Me.TextBox84.ReadOnly = True
+        Me.TextBox84.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.TextBox84.Size = New System.Drawing.Size(208, 19)
+        Me.TextBox84.TabIndex = 83
+        Me.TextBox84.Text = "Learning area"
+        Me.TextBox84.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'TextBox2
+        '
+        Me.TextBox2.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox2.Location = New System.Drawing.Point(211, 46)
+        Me.TextBox2.Margin = New System.Windows.Forms.Padding(2)
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.ReadOnly = True
+        Me.TextBox2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.TextBox2.Size = New System.Drawing.Size(381, 19)
+        Me.TextBox2.TabIndex = 84
+        Me.TextBox2.Text = "Annual National Assessment"
+        Me.TextBox2.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'TextBox3
+        '
+        Me.TextBox3.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox3.Location = New System.Drawing.Point(587, 46)
+        Me.TextBox3.Margin = New System.Windows.Forms.Padding(2)
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.ReadOnly = True
+        Me.TextBox3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.TextBox3.Size = New System.Drawing.Size(51, 19)
+        Me.TextBox3.TabIndex = 85
+        Me.TextBox3.Text = "Grade 3"
+        Me.TextBox3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'TextBox82
+        '
+        Me.TextBox82.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox82.Location = New System.Drawing.Point(635, 46)
+        Me.TextBox82.Margin = New System.Windows.Forms.Padding(2)
+        Me.TextBox82.Name = "TextBox82"
+        Me.TextBox82.ReadOnly = True
+        Me.TextBox82.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.TextBox82.Size = New System.Drawing.Size(51, 19)
+        Me.TextBox82.TabIndex = 86
+        Me.TextBox82.Text = "Grade 6"
+        Me.TextBox82.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'TextBox83
+        '
+        Me.TextBox83.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextBox83.Location = New System.Drawing.Point(683, 46)
+        Me.TextBox83.Margin = New System.Windows.Forms.Padding(2)
+        Me.TextBox83.Name = "TextBox83"
+        Me.TextBox83.ReadOnly = True
+        Me.TextBox83.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.TextBox83.Size = New System.Drawing.Size(51, 19)
+        Me.TextBox83.TabIndex = 87
+        Me.TextBox83.Text = "Grade 9"
+        Me.TextBox83.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'tb9NAvg
+        '
+        Me.tb9NAvg.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tb9NAvg.Location = New System.Drawing.Point(683, 65)
+        Me.tb9NAvg.Margin = New System.Windows.Forms.Padding(2)
+        Me.tb9NAvg.Name = "tb9NAvg"
+        Me.tb9NAvg.ReadOnly = True
+        Me.tb9NAvg.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.tb9NAvg.Size = New System.Drawing.Size(51, 19)
+        Me.tb9NAvg.TabIndex = 90
+        Me.tb9NAvg.Tag = "min=0,max=100"
+        Me.tb9NAvg.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'tb6NAvg
+        '
+        Me.tb6NAvg.BackColor = System.Drawing.SystemColors.Control
+        Me.tb6NAvg.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tb6NAvg.Location = New System.Drawing.Point(635, 65)
+        Me.tb6NAvg.Margin = New System.Windows.Forms.Padding(2)
+        Me.tb6NAvg.Name = "tb6NAvg"
+        Me.tb6NAvg.ReadOnly = True
+        Me.tb6NAvg.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.tb6NAvg.Size = New System.Drawing.Size(51, 19)
+        Me.tb6NAvg.TabIndex = 89
+        Me.tb6NAvg.Tag = "min=0,max=100"
+        Me.tb6NAvg.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        '
+        'tb3NAvg
+        '
+        Me.tb3NAvg.BackColor = System.Drawing.SystemColors.Control
+        Me.tb3NAvg.Font = New System.Drawing.Font("Microsoft Sans Serif", 7.8!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.tb3NAvg.Location = New System.Drawing.Point(587, 65)
+        Me.tb3NAvg.Margin = New System.Windows.Forms.Padding(2)
+        Me.tb3NAvg.Name = "tb3NAvg"
+        Me.tb3NAvg.ReadOnly = True
+        Me.tb3NAvg.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.tb3NAvg.Size = New System.Drawing.Size(51, 19)
+        Me.tb3NAvg.TabIndex = 88
+        Me.tb3NAvg.Tag = "min=0,max=100"
+        Me.tb3NAvg.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'tpGETFGood
         '

@@ -65,7 +65,7 @@ Partial Class fMain
         Me.tbQuintile.Name = "tbQuintile"
         Me.tbQuintile.Size = New System.Drawing.Size(52, 20)
         Me.tbQuintile.TabIndex = 2
-        Me.tbQuintile.Tag = ""
+        Me.tbQuintile.Tag = "min=1,max=5"
         Me.tbQuintile.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'tbEmail

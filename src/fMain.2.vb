@@ -100,7 +100,7 @@ tb1PGAchieve.TextChanged, tb2PGAchieve.TextChanged, tb3PGAchieve.TextChanged, tx
                     ' are considered.
                     If Not IsDBNull(rw.Cells(i).Value) Then 'only affect visible/editable cells
 
-                        Select Case rw.Cells(i).ValueType.ToString
+                        Select Case rw.Cells(i).Value.GetType.ToString
                             Case "System.String"
                                 If rw.Cells(i).Value <> "" Then rw.Cells(i).Style.BackColor = Color.White
                             Case "System.Int16", "System.Int32", "System.Integer", "System.Double", "System.Int64"
@@ -327,6 +327,12 @@ tb1PGAchieve.Validating, tb2PGAchieve.Validating, tb3PGAchieve.Validating
 
     Private Sub bClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bClose.Click
         Me.Close()
+    End Sub
+
+    Private Sub fMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        ' Mono validates every box on every tab before a form closes and cancels the close when
+        ' one fails, such as a Quintile the export left empty. Closing saves nothing, so it goes on.
+        e.Cancel = False
     End Sub
 
 

@@ -146,7 +146,6 @@ Partial Class fMain
         Me.TextBox37.TabIndex = 187
         Me.TextBox37.Text = "3.6 Staff Profile"
         Me.dgvExtraCurricula.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgvExtraCurricula.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgcActivity, Me.dgcParticipation})
         Me.dgvExtraCurricula.Location = New System.Drawing.Point(5, 46)
         Me.dgvExtraCurricula.Margin = New System.Windows.Forms.Padding(2)
         Me.dgvExtraCurricula.Name = "dgvExtraCurricula"
@@ -188,7 +187,6 @@ Partial Class fMain
         Me.dgNotQualified.AllowUserToDeleteRows = False
         Me.dgNotQualified.AllowUserToResizeRows = False
         Me.dgNotQualified.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgNotQualified.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.TeacherName, Me.QualifiedSubjName, Me.nQualifiedSubjName, Me.Duration, Me.EDID, Me.QualifiedSubjCode, Me.nQualifiedSubjCode})
         Me.dgNotQualified.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
         Me.dgNotQualified.Location = New System.Drawing.Point(7, 32)
         Me.dgNotQualified.Margin = New System.Windows.Forms.Padding(2)
@@ -251,8 +249,7 @@ Partial Class fMain
         Me.tpDevelopment_Attendance.Text = "Proffesional Development"
         Me.tpDevelopment_Attendance.UseVisualStyleBackColor = True
         Me.dgQualifications.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgQualifications.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgcFormal, Me.dgcNrStaff})
-        Me.dgQualifications.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
+        Me.dgQualifications.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnKeystrokeOrF2
         Me.dgQualifications.Location = New System.Drawing.Point(5, 321)
         Me.dgQualifications.Margin = New System.Windows.Forms.Padding(2)
         Me.dgQualifications.Name = "dgQualifications"
@@ -272,7 +269,6 @@ Partial Class fMain
         Me.dgcNrStaff.Name = "dgcNrStaff"
         Me.dgcNrStaff.Width = 130
         Me.dgCourses.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgCourses.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgcTrainingCourse, Me.dgcTrainingAttended, Me.dgcQuality, Me.dgcProvider})
         Me.dgCourses.Location = New System.Drawing.Point(5, 65)
         Me.dgCourses.Margin = New System.Windows.Forms.Padding(2)
         Me.dgCourses.Name = "dgCourses"
@@ -482,7 +478,6 @@ Partial Class fMain
         DataGridViewCellStyle6.WrapMode = System.Windows.Forms.DataGridViewTriState.[True]
         Me.dgLAttendance.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle6
         Me.dgLAttendance.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgLAttendance.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.dgcTerm})
         DataGridViewCellStyle7.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleCenter
         DataGridViewCellStyle7.BackColor = System.Drawing.SystemColors.Window
         DataGridViewCellStyle7.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -35,7 +35,6 @@ Partial Class fMain
         Dim DataGridViewCellStyle73 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Dim DataGridViewCellStyle74 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
         Me.dgSAchievement.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgSAchievement.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn64, Me.DataGridViewTextBoxColumn65, Me.DataGridViewTextBoxColumn66, Me.DataGridViewTextBoxColumn67, Me.DataGridViewTextBoxColumn68, Me.DataGridViewTextBoxColumn69, Me.DataGridViewTextBoxColumn70, Me.DataGridViewTextBoxColumn71, Me.DataGridViewTextBoxColumn72, Me.DataGridViewTextBoxColumn73, Me.DataGridViewTextBoxColumn74, Me.DataGridViewTextBoxColumn75})
         Me.dgSAchievement.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
         Me.dgSAchievement.Location = New System.Drawing.Point(5, 47)
         Me.dgSAchievement.Margin = New System.Windows.Forms.Padding(2)
@@ -226,7 +225,6 @@ Partial Class fMain
         Me.dgFETGood.AllowUserToDeleteRows = False
         Me.dgFETGood.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.dgFETGood.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgFETGood.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn14, Me.SubjectCode})
         Me.dgFETGood.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
         Me.dgFETGood.Location = New System.Drawing.Point(4, 50)
         Me.dgFETGood.Margin = New System.Windows.Forms.Padding(2)
@@ -324,7 +322,6 @@ Partial Class fMain
         Me.dgFETPoor.AllowUserToDeleteRows = False
         Me.dgFETPoor.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.DisplayedCells
         Me.dgFETPoor.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgFETPoor.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn33, Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35, Me.DataGridViewTextBoxColumn36, Me.DataGridViewTextBoxColumn37, Me.DataGridViewTextBoxColumn38})
         Me.dgFETPoor.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
         Me.dgFETPoor.Location = New System.Drawing.Point(6, 32)
         Me.dgFETPoor.Margin = New System.Windows.Forms.Padding(2)
@@ -442,7 +439,6 @@ Partial Class fMain
         Me.dgFETAchievement.AllowUserToDeleteRows = False
         Me.dgFETAchievement.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         Me.dgFETAchievement.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgFETAchievement.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn76, Me.DataGridViewTextBoxColumn77, Me.DataGridViewTextBoxColumn78, Me.DataGridViewTextBoxColumn79, Me.DataGridViewTextBoxColumn80, Me.DataGridViewTextBoxColumn81, Me.DataGridViewTextBoxColumn82, Me.DataGridViewTextBoxColumn83, Me.DataGridViewTextBoxColumn84, Me.DataGridViewTextBoxColumn85, Me.DataGridViewTextBoxColumn86, Me.DataGridViewTextBoxColumn87})
         Me.dgFETAchievement.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
         Me.dgFETAchievement.Location = New System.Drawing.Point(5, 47)
         Me.dgFETAchievement.Margin = New System.Windows.Forms.Padding(2)

@@ -66,6 +66,7 @@ Partial Class fMain
         Me.dgcTBNumber.DefaultCellStyle = DataGridViewCellStyle11
         Me.dgcTBNumber.HeaderText = "Number of books"
         Me.dgcTBNumber.Name = "dgcTBNumber"
+        Me.dgcTBNumber.ValueType = GetType(Integer)
         Me.dgcTBNumber.Width = 87
         Me.dgcSubjectCode.DataPropertyName = "SubjectCode"
         Me.dgcSubjectCode.HeaderText = "SubjectCode"

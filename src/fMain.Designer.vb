@@ -983,8 +983,8 @@ Partial Class fMain
         InitializeComponentPart5()
         InitializeComponentPart6()
         InitializeComponentPart7()
-        InitializeComponentPart8()
         InitializeComponentPart9()
+        InitializeComponentPart8()
     End Sub
 
 End Class

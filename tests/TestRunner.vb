@@ -72,7 +72,7 @@ Namespace Tests
             Registry.CurrentUser.DeleteSubKeyTree(SamsKey, False)
             If sData Is Nothing Then Return Nothing
             Dim sPath As String = IO.Path.Combine(Environment.CurrentDirectory, "SASAMS.mdb")
-            RunSql(sPath, IO.File.ReadAllText(IO.Path.Combine(My.Application.Info.DirectoryPath, "schema.sql")) & sData)
+            RunSql(sPath, My.Computer.FileSystem.ReadAllText(IO.Path.Combine(My.Application.Info.DirectoryPath, "schema.sql")) & sData)
             Registry.CurrentUser.CreateSubKey(SamsKey).SetValue("Database", sPath)
             Return sPath
         End Function
@@ -110,6 +110,7 @@ Namespace Tests
         Public Shared OnModal As Action(Of Form)
         Private Shared WithEvents tmrWatch As Timer
         Private Shared ReadOnly seen As New HashSet(Of Form)
+        Private Shared ReadOnly shown As New HashSet(Of Form)
 
         Public Shared Sub Start()
             If tmrWatch Is Nothing Then tmrWatch = New Timer With {.Interval = 50}
@@ -121,25 +122,39 @@ Namespace Tests
             Answers.Clear()
             OnModal = Nothing
             seen.Clear()
+            shown.Clear()
         End Sub
 
         Private Shared Sub tmrWatch_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmrWatch.Tick
+            ' A form is handled on the second tick that sees it, inside its own modal loop. A dialog
+            ' closed with Close is only hidden, and is new again when it is shown again.
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                If Not f.Visible OrElse seen.Contains(f) OrElse shown.Add(f) Then Continue For
+                shown.Remove(f)
+                seen.Add(f)
+                AddHandler f.VisibleChanged, AddressOf Forget
                 If f.GetType.Name = "MessageBoxForm" Then
-                    If seen.Add(f) Then AnswerBox(f)
-                ElseIf f.Modal AndAlso seen.Add(f) AndAlso OnModal IsNot Nothing Then
+                    AnswerBox(f)
+                ElseIf f.Modal AndAlso OnModal IsNot Nothing Then
                     OnModal(f)
                 End If
             Next
         End Sub
 
+        Private Shared Sub Forget(ByVal sender As Object, ByVal e As EventArgs)
+            Dim f As Form = CType(sender, Form)
+            If f.Visible Then Return
+            seen.Remove(f)
+            RemoveHandler f.VisibleChanged, AddressOf Forget
+        End Sub
+
         Private Shared Sub AnswerBox(ByVal f As Form)
             Dim fld = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Boxes.Add(f.Text & ": " & Convert.ToString(If(fld Is Nothing, "", fld.GetValue(f))))
-            Dim answer As DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.None)
+            ' The box's buttons are told apart by their text: Yes, No, OK.
+            Dim sAnswer As String = If(Answers.Count > 0, Answers.Dequeue().ToString, "")
             Dim buttons = f.Controls.OfType(Of Button)().ToList()
-            Dim btn = buttons.FirstOrDefault(Function(b) b.DialogResult = answer)
-            If btn Is Nothing Then btn = buttons.FirstOrDefault(Function(b) b.DialogResult = DialogResult.OK OrElse b.DialogResult = DialogResult.Yes)
+            Dim btn = If(buttons.FirstOrDefault(Function(b) b.Text.Replace("&", "") = sAnswer), buttons(0))
             btn.PerformClick()
         End Sub
 

@@ -9,7 +9,7 @@ INSERT INTO General_Info (EmisCode, SchoolName, ProvincialDep, PostalAddressType
     SchoolLevel)
 VALUES ('700400123', 'Sample Combined School', 'Limpopo', 'Box', 'PO Box 123',
     'Polokwane', '0700', '12 Main Road', 'Polokwane', '0699', 'office@sample-school.example',
-    'Region 1', 'District 2', 'Circuit 3', 'Combined');
+    'Region 1', 'District 2', 'Circuit 3', 5);
 
 INSERT INTO SchoolGrades (ID, SchoolGrade) VALUES
     (1, 'Yes'), (2, 'Yes'), (3, 'Yes'), (4, 'Yes'), (5, 'Yes'), (6, 'Yes'),

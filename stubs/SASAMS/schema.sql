@@ -4,7 +4,8 @@
 -- DOUBLE; text TEXT; dates DATETIME holding 'YYYY-MM-DD HH:MM:SS'.
 
 -- The school. ProvincialDep is a province's name; PostalAddressType is Village, Box, PBag or
--- Building, and says which address field PostAddress1 fills.
+-- Building, and says which address field PostAddress1 fills; SchoolLevel 1 pre-primary,
+-- 2 primary, 3 secondary, 4 intermediate, 5 combined.
 CREATE TABLE General_Info (
     EmisCode TEXT,
     SchoolName TEXT,
@@ -20,7 +21,7 @@ CREATE TABLE General_Info (
     Region TEXT,
     District TEXT,
     Circuit TEXT,
-    SchoolLevel TEXT
+    SchoolLevel INTEGER
 );
 
 -- One row a grade (ID 1 to 12); SchoolGrade is 'Yes' when the school has that grade, 'No' when not.
