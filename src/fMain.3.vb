@@ -108,6 +108,12 @@ Partial Public Class fMain
             cnnTo.Close()
         Catch ex As Exception
         End Try
+
+        ' Mono shows a tab chosen while the window was closed over the one open before, so only the
+        ' chosen page stays visible.
+        For Each tp As TabPage In TcMain.TabPages
+            If tp IsNot TcMain.SelectedTab Then tp.Hide()
+        Next
     End Sub
     Private Sub LoadGeneral()
         Dim drTo As DataRow

@@ -136,7 +136,9 @@ Namespace Tests
                 If f.GetType.Name = "MessageBoxForm" Then
                     AnswerBox(f)
                 ElseIf f.Modal AndAlso OnModal IsNot Nothing Then
-                    OnModal(f)
+                    ' Run outside the tick, so that the boxes and forms it opens are handled too.
+                    Dim handler As Action(Of Form) = OnModal
+                    f.BeginInvoke(Sub() handler(f))
                 End If
             Next
         End Sub
