@@ -20,10 +20,12 @@ Public Class fMenu
     End Sub
 
     ''' <summary>
-    ''' Both exit buttons share this handler. Application.Exit closes every open form.
+    ''' Both exit buttons share this handler. Application.Exit closes every open form; under Mono
+    ''' it ends only the menu's own dialog loop, so End ends the program.
     ''' </summary>
     Private Sub bExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bExit.Click, Button14.Click
         Application.Exit()
+        End
     End Sub
 
     Private Sub bForeword_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bForeword.Click

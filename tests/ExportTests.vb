@@ -10,11 +10,11 @@ Namespace Tests
             "INSERT INTO General_Info VALUES ('500100200','Test School','Gauteng','Box','PO Box 1','Town','0001','1 Main Rd','Town','0002','a@b.c','R1','D1','C1','2');" &
             "INSERT INTO SchoolGrades VALUES (12,'Yes');" &
             "INSERT INTO ReportLanguages VALUES (1,'English');" &
-            "INSERT INTO Learner_Info VALUES (1,'Male',12,'C',1,3,1,9),(2,'Female',12,'C',1,0,0,0),(3,'Female',3,'C',1,0,0,0);" &
+            "INSERT INTO Learner_Info VALUES (1,'Male',12,'C',1,3,1,9),(2,'Female',12,'C',1,0,0,0),(3,'Female',3,'C',1,0,0,0),(4,'Male',6,'L',1,0,0,0),(5,'Male',9,'L',1,0,0,0);" &
             "INSERT INTO LearnerProgression VALUES (1,2026),(2,2026),(3,2026);" &
-            "INSERT INTO Subjects VALUES (1,'MAT03','Mathematics Grade 3',3),(2,'ENGHL12','English Home Language',12),(3,'PHS12','Life Sciences',12);" &
+            "INSERT INTO Subjects VALUES (1,'MAT03','Mathematics Grade 3',3),(2,'ENGHL12','English Home Language',12),(3,'PHS12','Physical Sciences',12),(4,'ENGHL06','English Home Language',6),(5,'NSC09','Natural Sciences',9);" &
             "INSERT INTO ReportCycles VALUES (4,2026,4,-1),(1,2026,1,0);" &
-            "INSERT INTO ReportMarks VALUES (3,1,4,2026,70,5),(1,2,4,2026,50,4),(2,2,4,2026,50,4),(1,3,4,2026,49,3),(2,3,4,2026,50,4),(1,3,1,2026,10,1);" &
+            "INSERT INTO ReportMarks VALUES (3,1,4,2026,70,5),(1,2,4,2026,50,4),(2,2,4,2026,50,4),(1,3,4,2026,49,3),(2,3,4,2026,50,4),(1,3,1,2026,10,1),(4,4,4,2026,60,5),(5,5,4,2026,60,5);" &
             "INSERT INTO SchoolTerms VALUES (2026,1,'2026-01-10 00:00:00','2026-03-20 00:00:00');" &
             "INSERT INTO AbsenteeStatistics VALUES ('2026-02-02 00:00:00',3,200,300),('2026-02-02 00:00:00',12,95,100),('2026-06-01 00:00:00',12,1,100);" &
             "INSERT INTO StaffAbsenteeStatistics VALUES ('2026-05-04 00:00:00','E',1900,2000),('2026-05-04 00:00:00','N',99,100);" &
@@ -76,8 +76,8 @@ Namespace Tests
             Export()
             ' GoodGr12 is 50: an average of exactly 50 is good, 49.5 is not; the term 1 mark of
             ' 10 is in no final-promotion cycle.
-            CheckEqual("ENGHL12,MAT03", String.Join(",", Query(ReportFile, "SELECT SubjectCode FROM tbl_GoodSubjects ORDER BY SubjectCode").Rows.Cast(Of DataRow).Select(Function(r) r(0))), "good subjects")
-            CheckEqual("PHS12", String.Join(",", Query(ReportFile, "SELECT SubjectCode FROM tbl_BadSubjects").Rows.Cast(Of DataRow).Select(Function(r) r(0))), "bad subjects")
+            CheckEqual("ENGHL06,ENGHL12,MAT03,NSC09", String.Join(",", Query(ReportFile, "SELECT SubjectCode FROM tbl_GoodSubjects ORDER BY SubjectCode").Rows.Cast(Of DataRow).Select(Function(r) r(0))), "good subjects")
+            CheckEqual("PHS12", String.Join(",", Query(ReportFile, "SELECT SubjectCode FROM tbl_BadSubjects ORDER BY SubjectCode").Rows.Cast(Of DataRow).Select(Function(r) r(0))), "bad subjects")
             CheckEqual("49.5|1|1", String.Join("|", Query(ReportFile, "SELECT Performance, c40_50, c50_60 FROM tbl_SubjectAchievements WHERE SubjectCode = 'PHS12'").Rows(0).ItemArray), "subject achievement bands")
             ' Attendance is a percentage to two decimals, per grade over the term's weeks only.
             CheckEqual("66.67", Query(ReportFile, "SELECT Attendance FROM tbl_LearnerAttendance WHERE GradeID = 3").Rows(0)(0), "grade 3 attendance")

@@ -24,6 +24,13 @@ Namespace Tests
                 ' Each test starts in an empty working folder, with fresh default forms and no
                 ' report file open.
                 Environment.CurrentDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "aapr-test-" & Guid.NewGuid.ToString("N"))).FullName
+                ' A test that hangs on a dialog ends the run instead of CI's time.
+                Dim sName As String = m.DeclaringType.Name & "." & m.Name
+                Dim watchdog As New Threading.Timer(Sub()
+                                                        Console.WriteLine("FAIL " & sName & ": no end after 180 s")
+                                                        Console.WriteLine(iPassed & " passed, " & (iFailed + 1) & " failed")
+                                                        Environment.Exit(1)
+                                                    End Sub, Nothing, 180000, Threading.Timeout.Infinite)
                 Try
                     m.Invoke(If(m.IsStatic, Nothing, Activator.CreateInstance(m.DeclaringType)), Nothing)
                     iPassed += 1
@@ -32,6 +39,7 @@ Namespace Tests
                     iFailed += 1
                     Console.WriteLine("FAIL " & m.DeclaringType.Name & "." & m.Name & ": " & ex.InnerException.ToString)
                 Finally
+                    watchdog.Dispose()
                     Modal.Reset()
                     ResetForms()
                     Environment.CurrentDirectory = sHome
