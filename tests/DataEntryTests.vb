@@ -84,10 +84,7 @@ Namespace Tests
                                     f.Close()
                                 End If
                             End Sub
-            fExportScreen.Close()
-            My.Forms.fExportScreen = Nothing
-            fExportScreen.Show()
-            Modal.WaitFor(Function() fExportScreen.Visible)
+            ExportTests.Restart()
             fExportScreen.Button2.PerformClick()
             CheckEqual("Our year", sIntro, "foreword shown again")
         End Sub

@@ -36,6 +36,14 @@ Namespace Tests
             Modal.WaitFor(Function() fExportScreen.Visible)
         End Sub
 
+        ''' <summary>Starts the start screen anew, as the program's next start would.</summary>
+        Public Shared Sub Restart()
+            fExportScreen.Close()
+            My.Forms.fExportScreen = Nothing
+            fExportScreen.Show()
+            Modal.WaitFor(Function() fExportScreen.Visible)
+        End Sub
+
         Public Shared Sub Export()
             StartOnSams()
             fExportScreen.bExport.PerformClick()
@@ -101,12 +109,9 @@ Namespace Tests
 
         Public Sub TestContinueAfterExportOpensTheMenuAndExportAgainAsks()
             Export()
-            fExportScreen.Close()
-            My.Forms.fExportScreen = Nothing
             Modal.Boxes.Clear()
             Dim sMenuFile As String = Nothing
-            fExportScreen.Show()
-            Modal.WaitFor(Function() fExportScreen.Visible)
+            Restart()
             Modal.OnModal = Sub(f)
                                 If TypeOf f Is fMenu Then sMenuFile = CType(f, fMenu).lFileName.Text : f.Close()
                             End Sub

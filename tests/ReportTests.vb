@@ -17,10 +17,7 @@ Namespace Tests
                                     f.Close()
                                 End If
                             End Sub
-            fExportScreen.Close()
-            My.Forms.fExportScreen = Nothing
-            fExportScreen.Show()
-            Modal.WaitFor(Function() fExportScreen.Visible)
+            ExportTests.Restart()
             fExportScreen.Button2.PerformClick()
             CheckEqual("ANNUAL ACADEMIC PERFORMANCE REPORT 2027", sTitle, "report title")
             Check(sReport.StartsWith(sTitle), "the viewer shows the title")
