@@ -19,7 +19,6 @@ Namespace Global.CrystalDecisions.Shared
     End Class
 
     Public Interface IParameterField
-        Property ParameterFieldName As String
     End Interface
 
     Public Class ParameterDiscreteValue
@@ -28,7 +27,7 @@ Namespace Global.CrystalDecisions.Shared
 
     Public Class ParameterField
         Implements IParameterField
-        Public Property ParameterFieldName As String Implements IParameterField.ParameterFieldName
+        Public Property ParameterFieldName As String
         Public ReadOnly Property CurrentValues As New List(Of ParameterDiscreteValue)
     End Class
 
@@ -73,10 +72,9 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
 
     Public Class Table
         Public ReadOnly Property LogOnInfo As New CrystalDecisions.Shared.TableLogOnInfo
-        Public Property AppliedLogOnInfo As CrystalDecisions.Shared.TableLogOnInfo
 
+        ' The rows come from SetDataSource; no database is logged on to.
         Public Sub ApplyLogOnInfo(ByVal info As CrystalDecisions.Shared.TableLogOnInfo)
-            AppliedLogOnInfo = info
         End Sub
     End Class
 
