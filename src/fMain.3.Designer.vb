@@ -249,7 +249,7 @@ Partial Class fMain
         Me.tpDevelopment_Attendance.Text = "Proffesional Development"
         Me.tpDevelopment_Attendance.UseVisualStyleBackColor = True
         Me.dgQualifications.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
-        Me.dgQualifications.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnKeystrokeOrF2
+        Me.dgQualifications.EditMode = System.Windows.Forms.DataGridViewEditMode.EditOnEnter
         Me.dgQualifications.Location = New System.Drawing.Point(5, 321)
         Me.dgQualifications.Margin = New System.Windows.Forms.Padding(2)
         Me.dgQualifications.Name = "dgQualifications"

@@ -109,10 +109,11 @@ Partial Public Class fMain
         Catch ex As Exception
         End Try
 
-        ' Mono shows a tab chosen while the window was closed over the one open before, so only the
-        ' chosen page stays visible.
+        ' Mono shows a tab chosen while the window was closed over the one open before, and does not
+        ' show the page that takes the place of a removed selected page, so only the selected page
+        ' is made visible.
         For Each tp As TabPage In TcMain.TabPages
-            If tp IsNot TcMain.SelectedTab Then tp.Hide()
+            If tp Is TcMain.SelectedTab Then tp.Show() Else tp.Hide()
         Next
     End Sub
     Private Sub LoadGeneral()

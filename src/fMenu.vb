@@ -13,6 +13,9 @@ Public Class fMenu
         ' C:\ExportData\AAPR\school.mdb.
         Dim conString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=C:\ExportData\AAPR\" + lFileName.Text + ";Jet OLEDB:Database Password=<database-password>;"
         fMain.lFilename.Text = conString
+        ' A phase's good-subjects page taken out of TcMain for having no subjects opens on its
+        ' poor-subjects page instead.
+        If tp.Parent Is Nothing Then tp = fMain.TcMain.TabPages(tp.Name.Replace("Good", "Poor"))
         fMain.TcMain.SelectedTab = tp
         ' ShowDialog blocks the menu until the data-entry window closes. The tab is selected first
         ' so the window opens on the requested section.

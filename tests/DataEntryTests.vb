@@ -89,6 +89,31 @@ Namespace Tests
             CheckEqual("Our year", sIntro, "foreword shown again")
         End Sub
 
+        Public Sub TestPhaseWithoutGoodSubjectsOpensOnItsPoorSubjects()
+            Dim opened As New List(Of String)
+            ExportTests.StartOnSams()
+            ' Grade 6 English at 20 leaves the intermediate phase with no good subject.
+            RunSql("SASAMS.mdb", "UPDATE ReportMarks SET Mark = 20 WHERE SubjectId = 4")
+            Modal.OnModal = Sub(f)
+                                If TypeOf f Is fMenu Then
+                                    CType(f, fMenu).btnLearnerPerform.PerformClick()
+                                    CType(f, fMenu).btnInterPhase.PerformClick()
+                                    CType(f, fMenu).btnInterPhase.PerformClick()
+                                    f.Close()
+                                ElseIf TypeOf f Is fMain Then
+                                    Dim m As fMain = CType(f, fMain)
+                                    opened.Add(If(m.TcMain.SelectedTab Is Nothing, "", m.TcMain.SelectedTab.Name) & "|" & m.tpGETIPoor.Visible & "|" & m.dgIPoor.Rows.Count)
+                                    If m.dgIPoor.Rows.Count > 0 Then m.dgIPoor.Rows(0).Cells(2).Value = "Reading" & opened.Count
+                                    m.bSave.PerformClick()
+                                    f.Close()
+                                End If
+                            End Sub
+            fExportScreen.bExport.PerformClick()
+            CheckEqual("tpGETIPoor|True|1,tpGETIPoor|True|1", String.Join(",", opened), "pages opened, twice")
+            CheckEqual("Reading2", Query(ExportTests.ReportFile, "SELECT Challenges FROM tbl_BadSubjects WHERE GradeID = 6").Rows(0)(0), "saved poor subject")
+            CheckEqual("", String.Join(" / ", Modal.Boxes), "message boxes")
+        End Sub
+
         Public Sub TestNumberBoxesRefuseBadNumbers()
             Dim results As New List(Of String)
             UseMenu({"bForeword"}, Sub(m)

@@ -100,7 +100,15 @@ Namespace Tests
             StartOnSams()
             Modal.OnModal = Sub(f) bMenu = True
             Check(Not fExportScreen.Button2.Enabled, "Continue is off before an export")
-            ' An export that cannot open SA-SAMS ends in Continue's refusal.
+            fExportScreen.Button2.PerformClick()
+            Check(Not bMenu, "no menu")
+            Check(Not IO.Directory.Exists("C:/ExportData/AAPR"), "no report file")
+        End Sub
+
+        Public Sub TestExportThatCannotOpenSamsEndsInTheRefusal()
+            Dim bMenu As Boolean = False
+            StartOnSams()
+            Modal.OnModal = Sub(f) bMenu = True
             My.Computer.FileSystem.DeleteFile(IO.Path.GetFullPath("SASAMS.mdb"))
             fExportScreen.bExport.PerformClick()
             Check(Modal.Boxes.Any(Function(s) s.Contains("You have not exported your data")), "refusal: " & String.Join(" / ", Modal.Boxes))

@@ -20,10 +20,14 @@ Namespace Tests
             ExportTests.Restart()
             fExportScreen.Button2.PerformClick()
             CheckEqual("ANNUAL ACADEMIC PERFORMANCE REPORT 2027", sTitle, "report title")
-            Check(sReport.StartsWith(sTitle), "the viewer shows the title")
-            Check(sReport.Contains("SchoolName=Test School"), "general information shown")
-            Check(sReport.Contains("Introduction=Our year"), "foreword shown")
-            Check(sReport.Contains("TotalEnrolment=3"), "enrolment shown")
+            ' The viewer's text holds the title and the main report's rows, then each subreport's
+            ' rows under its "[name]" heading.
+            Dim sections As String() = sReport.Split({vbCrLf & "["}, StringSplitOptions.None)
+            Dim subreport = Function(sName As String) sections.FirstOrDefault(Function(s) s.StartsWith(sName & "]"))
+            Check(sections(0).StartsWith(sTitle), "the viewer shows the title")
+            Check(sections(0).Contains("tbl_GeneralInfo: NatEmis=500100200; DataYear=2026") AndAlso sections(0).Contains("SchoolName=Test School"), "main report: " & sections(0))
+            Check(subreport("crForeword.rpt").Contains("Introduction=Our year"), "foreword subreport")
+            Check(subreport("crLearnerInfo.rpt").Contains("tbl_Enrolment: NatEmis=500100200; DataYear=2026") AndAlso subreport("crLearnerInfo.rpt").Contains("TotalEnrolment=3"), "enrolment subreport")
         End Sub
     End Class
 
