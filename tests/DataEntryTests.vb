@@ -8,11 +8,13 @@ Namespace Tests
     Public Class DataEntryTests
 
         ''' <summary>
-        ''' Exports the test's SA-SAMS data, then in the menu that opens clicks each given button
-        ''' (a section's sub-menu button after its section button) and runs onMain on the window.
+        ''' Exports the test's SA-SAMS data, changed first by sSamsSql if given, then in the menu that
+        ''' opens clicks each given button (a section's sub-menu button after its section button) and
+        ''' runs onMain on each window that opens.
         ''' </summary>
-        Private Shared Sub UseMenu(ByVal buttons As String(), ByVal onMain As Action(Of fMain))
+        Private Shared Sub UseMenu(ByVal buttons As String(), ByVal onMain As Action(Of fMain), Optional ByVal sSamsSql As String = Nothing)
             ExportTests.StartOnSams()
+            If sSamsSql IsNot Nothing Then RunSql("SASAMS.mdb", sSamsSql)
             Modal.OnModal = Sub(f)
                                 If TypeOf f Is fMenu Then
                                     For Each sButton In buttons
@@ -91,24 +93,13 @@ Namespace Tests
 
         Public Sub TestPhaseWithoutGoodSubjectsOpensOnItsPoorSubjects()
             Dim opened As New List(Of String)
-            ExportTests.StartOnSams()
-            ' Grade 6 English at 20 leaves the intermediate phase with no good subject.
-            RunSql("SASAMS.mdb", "UPDATE ReportMarks SET Mark = 20 WHERE SubjectId = 4")
-            Modal.OnModal = Sub(f)
-                                If TypeOf f Is fMenu Then
-                                    CType(f, fMenu).btnLearnerPerform.PerformClick()
-                                    CType(f, fMenu).btnInterPhase.PerformClick()
-                                    CType(f, fMenu).btnInterPhase.PerformClick()
-                                    f.Close()
-                                ElseIf TypeOf f Is fMain Then
-                                    Dim m As fMain = CType(f, fMain)
-                                    opened.Add(If(m.TcMain.SelectedTab Is Nothing, "", m.TcMain.SelectedTab.Name) & "|" & m.tpGETIPoor.Visible & "|" & m.dgIPoor.Rows.Count)
-                                    If m.dgIPoor.Rows.Count > 0 Then m.dgIPoor.Rows(0).Cells(2).Value = "Reading" & opened.Count
-                                    m.bSave.PerformClick()
-                                    f.Close()
-                                End If
-                            End Sub
-            fExportScreen.bExport.PerformClick()
+            ' Grade 6 English at 20 leaves the intermediate phase with no good subject; 4.3 is opened twice.
+            UseMenu({"btnLearnerPerform", "btnInterPhase", "btnInterPhase"},
+                    Sub(m)
+                        opened.Add(If(m.TcMain.SelectedTab Is Nothing, "", m.TcMain.SelectedTab.Name) & "|" & m.tpGETIPoor.Visible & "|" & m.dgIPoor.Rows.Count)
+                        If m.dgIPoor.Rows.Count > 0 Then m.dgIPoor.Rows(0).Cells(2).Value = "Reading" & opened.Count
+                        m.bSave.PerformClick()
+                    End Sub, "UPDATE ReportMarks SET Mark = 20 WHERE SubjectId = 4")
             CheckEqual("tpGETIPoor|True|1,tpGETIPoor|True|1", String.Join(",", opened), "pages opened, twice")
             CheckEqual("Reading2", Query(ExportTests.ReportFile, "SELECT Challenges FROM tbl_BadSubjects WHERE GradeID = 6").Rows(0)(0), "saved poor subject")
             CheckEqual("", String.Join(" / ", Modal.Boxes), "message boxes")

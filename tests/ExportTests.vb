@@ -51,13 +51,10 @@ Namespace Tests
 
         Public Sub TestExportWritesEachSectionAndOpensTheMenu()
             Dim sMenuFile As String = Nothing
-            Modal.Start()
-            MakeSams(SamsData)
+            StartOnSams()
             Modal.OnModal = Sub(f)
                                 If TypeOf f Is fMenu Then sMenuFile = CType(f, fMenu).lFileName.Text : f.Close()
                             End Sub
-            fExportScreen.Show()
-            Modal.WaitFor(Function() fExportScreen.Visible)
             fExportScreen.bExport.PerformClick()
             CheckEqual("", String.Join(" / ", Modal.Boxes), "message boxes")
             CheckEqual("2026AAPR500100200.mdb", sMenuFile, "menu's file")
