@@ -60,8 +60,11 @@ Public Class ExportScreen
 
             cnnFrom.Open()
             cmdFrom.Connection = cnnFrom
-            GetEmis()
-            cnnFrom.Close()
+            Try
+                GetEmis()
+            Finally
+                cnnFrom.Close()
+            End Try
 
             isNew = isNewExtract()
 
@@ -205,23 +208,26 @@ Public Class ExportScreen
         dsTo.Tables.Clear()
 
         cnnTo.Open()
-        cmdTo.Connection = cnnTo
+        Try
+            cmdTo.Connection = cnnTo
 
 
-        'Get General Info  
-        LoadTable2(dsTo, "tbl_GeneralInfo")
+            'Get General Info  
+            LoadTable2(dsTo, "tbl_GeneralInfo")
 
-        tblYears = dsTo.Tables("tbl_GeneralInfo")
-        ' With no rows this is ReDim (0 To -1), an empty array, and no year then counts as
-        ' exported.
-        ReDim SurveyYears(0 To tblYears.Rows.Count - 1)
+            tblYears = dsTo.Tables("tbl_GeneralInfo")
+            ' With no rows this is ReDim (0 To -1), an empty array, and no year then counts as
+            ' exported.
+            ReDim SurveyYears(0 To tblYears.Rows.Count - 1)
 
-        i = 0
-        For Each dr In tblYears.Rows
-            SurveyYears(i) = CInt(dr("DataYear"))
-            i = i + 1
-        Next
-        cnnTo.Close()
+            i = 0
+            For Each dr In tblYears.Rows
+                SurveyYears(i) = CInt(dr("DataYear"))
+                i = i + 1
+            Next
+        Finally
+            cnnTo.Close()
+        End Try
     End Sub
 
     Private Sub cbxYear_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbxYear.SelectedIndexChanged
@@ -384,7 +390,7 @@ Public Class ExportScreen
 
         Catch ex As Exception
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Sub
 
@@ -427,7 +433,7 @@ Public Class ExportScreen
             dr.Close()
         Catch ex As Exception
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Sub
 
@@ -480,7 +486,7 @@ dr("90-100")
             dr.Close()
         Catch ex As Exception
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Sub
     Private Sub ExportSubjectPerformance()
@@ -517,10 +523,12 @@ dr("90-100")
                 ' example, GTotal 1300 over 20 learners gives 65, which is "good" when the setting
                 ' is 60. Each group has at least one learner, so the divisor is never 0.
                 If dr("GTotal") / (dr("NrLearners") * 1.0) >= iGoodGr12 Then
+                    DoDelete("tbl_BadSubjects", "NatEMIS|DataYear|SubjectCode|GradeID", sPK & "|" & dr("Code") & "|" & dr("SubjectGrade"))
                     If DoUpdate("tbl_GoodSubjects", sFields, sValues, "NatEMIS|DataYear|SubjectCode|GradeID", sPK & "|" & dr("Code") & "|" & dr("SubjectGrade")) = 0 Then
                         DoInsert("tbl_GoodSubjects", sFields, sValues)
                     End If
                 Else
+                    DoDelete("tbl_GoodSubjects", "NatEMIS|DataYear|SubjectCode|GradeID", sPK & "|" & dr("Code") & "|" & dr("SubjectGrade"))
                     If DoUpdate("tbl_BadSubjects", sFields, sValues, "NatEMIS|DataYear|SubjectCode|GradeID", sPK & "|" & dr("Code") & "|" & dr("SubjectGrade")) = 0 Then
                         DoInsert("tbl_BadSubjects", sFields, sValues)
                     End If
@@ -532,7 +540,7 @@ dr("90-100")
 
         Catch ex As Exception
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
         End Try
     End Sub
 
@@ -582,7 +590,7 @@ dr("90-100")
             Loop
             dr.Close()
         Catch ex As Exception
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ". Please complete ANA in SAMS. " & vbNewLine & "Error Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -648,7 +656,7 @@ dr("90-100")
             Next
 
         Catch ex As Exception
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -711,7 +719,7 @@ dr("90-100")
             dr.Close()
 
         Catch ex As Exception
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -755,7 +763,7 @@ dr("90-100")
 
             dr.Close()
         Catch ex As Exception
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -939,7 +947,7 @@ dr("90-100")
             Next
 
         Catch ex As Exception
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -1040,7 +1048,7 @@ dr("90-100")
             End If
 
         Catch ex As Exception
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -1189,7 +1197,7 @@ dr("90-100")
             End If
 
         Catch ex As Exception
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -1316,7 +1324,7 @@ dr("90-100")
             End If
 
         Catch ex As Exception
-            dr.Close()
+            If dr IsNot Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -1381,7 +1389,8 @@ dr("90-100")
             sPK = sEmis & "|" & CInt(iDataYear)
 
             var = drSchool("ProvincialDep")
-            ' Each branch appends one code and its separator. The codes 1 to 9 follow this order.
+            ' Each branch appends one code and its separator, and a province that is not recognised
+            ' gets 0, as the code column takes no empty text. The codes 1 to 9 follow this order.
             If var = "Western Cape" Then
                 strValues = strValues & "1|"
             ElseIf var = "Eastern Cape" Then
@@ -1400,6 +1409,8 @@ dr("90-100")
                 strValues = strValues & "8|"
             ElseIf var = "Limpopo" Then
                 strValues = strValues & "9|"
+            Else
+                strValues = strValues & "0|"
             End If
 
             strValues = strValues & iDataYear & "|"
