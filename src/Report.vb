@@ -280,4 +280,16 @@ Public Class Report
     crViewer.ReportSource = rptSurvey
 
   End Sub
+
+  ''' <summary>
+  ''' Releases the report document and its engine job when the form closes.
+  ''' </summary>
+  Private Sub frmReport_FormClosed(sender As Object, e As EventArgs) Handles MyBase.FormClosed
+    If rptSurvey IsNot Nothing Then
+      crViewer.ReportSource = Nothing
+      rptSurvey.Close()
+      rptSurvey.Dispose()
+      rptSurvey = Nothing
+    End If
+  End Sub
 End Class

@@ -105,6 +105,12 @@ Namespace Global.CrystalDecisions.CrystalReports.Engine
             DataSource = source
         End Sub
 
+        ' Lets go of the bound data and the subreports.
+        Public Sub Close()
+            DataSource = Nothing
+            subreportList.Clear()
+        End Sub
+
         ' A subreport is made the first time its name is asked for, in the order the program binds them.
         Public ReadOnly Property Subreports(ByVal name As String) As ReportDocument
             Get
