@@ -44,6 +44,7 @@ Public Class fExportScreen
             Dim regKey As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\VB and VBA Program Settings\MivatiaEmis\Startup", False)
             If Not regKey Is Nothing Then
                 Dim sDBPath As String = CType(regKey.GetValue("Database"), String)
+                regKey.Close()
                 cnnFrom.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0; Data Source=" & sDBPath & ";Jet OLEDB:Database Password=YOUR_SAMS_DB_PASSWORD;"
             Else
                 MessageBox.Show("There's no SA-SAMS database detected on the system", "No SA-SAMS database", MessageBoxButtons.OK, MessageBoxIcon.Warning)
@@ -57,9 +58,12 @@ Public Class fExportScreen
             ' reopened by bExport_Click.
             cnnFrom.Open()
             cmdFrom.Connection = cnnFrom
-            GetEmis()
-            isGrade12()
-            cnnFrom.Close()
+            Try
+                GetEmis()
+                isGrade12()
+            Finally
+                cnnFrom.Close()
+            End Try
             ' True means no report file exists yet for iDataYear and this school. This must run
             ' after GetEmis, because the file name contains sEmis.
             isNew = isNewExtract()
@@ -172,19 +176,22 @@ Public Class fExportScreen
         cnnTo.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & sDBPAth & ";Jet OLEDB:Database Password=YOUR_AAPR_DB_PASSWORD;"
         dsTo.Tables.Clear()
         cnnTo.Open()
-        cmdTo.Connection = cnnTo
-        LoadTable2(dsTo, "tbl_GeneralInfo")
-        Dim tbl As DataTable = dsTo.Tables("tbl_GeneralInfo")
-        ' The array is sized to the row count, so a file with no tbl_GeneralInfo rows leaves
-        ' SurveyYears empty and no year enables Continue.
-        ReDim SurveyYears(tbl.Rows.Count - 1)
-        Dim dr As DataRow
-        Dim i As Integer = 0
-        For Each dr In tbl.Rows
-            SurveyYears(i) = CType(dr("DataYear"), Integer)
-            i += 1
-        Next
-        cnnTo.Close()
+        Try
+            cmdTo.Connection = cnnTo
+            LoadTable2(dsTo, "tbl_GeneralInfo")
+            Dim tbl As DataTable = dsTo.Tables("tbl_GeneralInfo")
+            ' The array is sized to the row count, so a file with no tbl_GeneralInfo rows leaves
+            ' SurveyYears empty and no year enables Continue.
+            ReDim SurveyYears(tbl.Rows.Count - 1)
+            Dim dr As DataRow
+            Dim i As Integer = 0
+            For Each dr In tbl.Rows
+                SurveyYears(i) = CType(dr("DataYear"), Integer)
+                i += 1
+            Next
+        Finally
+            cnnTo.Close()
+        End Try
     End Sub
 
     ''' <summary>
@@ -368,7 +375,7 @@ Label1:
             dr.Close()
         Catch ex As Exception
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
         End Try
 
 
@@ -406,7 +413,7 @@ Label1:
             dr.Close()
         Catch ex As Exception
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
         End Try
 
 
@@ -460,7 +467,7 @@ Label1:
             dr.Close()
         Catch ex As Exception
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
         End Try
 
 
@@ -510,7 +517,7 @@ Label1:
             dr.Close()
         Catch ex As Exception
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
         End Try
     End Sub
 
@@ -563,7 +570,7 @@ Label1:
             End If
             dr.Close()
         Catch ex As Exception
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ". Please complete ANA in SAMS. " & vbNewLine & "Error Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -614,7 +621,7 @@ Label1:
                 dr.Close()
             Next
         Catch ex As Exception
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -662,7 +669,7 @@ Label1:
             End If
             dr.Close()
         Catch ex As Exception
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -703,7 +710,7 @@ Label1:
 
             dr.Close()
         Catch ex As Exception
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -852,7 +859,7 @@ Label1:
                 dr.Close()
             Next
         Catch ex As Exception
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -926,7 +933,7 @@ Label1:
 
 
         Catch ex As Exception
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -1047,7 +1054,7 @@ Label1:
 
 
         Catch ex As Exception
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -1146,7 +1153,7 @@ Label1:
             End If
 
         Catch ex As Exception
-            dr.Close()
+            If Not dr Is Nothing Then dr.Close()
             MessageBox.Show("There was an error exporting " & sErrSection & ".  Message: " & ex.Message, sErrSection, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -1182,7 +1189,8 @@ Label1:
             sEmis = CType(drro("EmisCode"), String)
             sPK = sEmis & "|" & iDataYear
 
-            ' Province names map to codes 1 to 9 in the order listed.
+            ' Province names map to codes 1 to 9 in the order listed. Any other name gets 0, as the
+            ' code column takes no empty text.
             Select Case drro("ProvincialDep")
                 Case "Western Cape"
                     values = values & "1|"
@@ -1202,6 +1210,8 @@ Label1:
                     values = values & "8|"
                 Case "Limpopo"
                     values = values & "9|"
+                Case Else
+                    values = values & "0|"
             End Select
             values = values & iDataYear & "|"
             values = values & drro("SchoolName") & "|"
