@@ -53,8 +53,8 @@ Partial Public Class fMain
             LoadTableCond(dsTo, "temp_EdNotQual", sTable, "NatEmis|DataYear|Qualified", sPK & "|0", sSelect, "TeacherName")
             LoadTableCond(dsTo, "temp_EdQual", sTable, "NatEmis|DataYear|Qualified", sPK & "|-1", sSelect, "TeacherName")
 
-            ' The distinct EdID count of each list decides which list drives the loop. The other
-            ' list is matched to each teacher by EDID.
+            ' The distinct EdIDs of both lists together drive the loop. Each list is matched to
+            ' each teacher by EDID.
             Dim iQualTeach As Int16 = dsTo.Tables("temp_EdQual").DefaultView.ToTable(True, "EdID").Rows.Count
             Dim iNotQualTeach As Int16 = dsTo.Tables("temp_EdNotQual").DefaultView.ToTable(True, "EdID").Rows.Count
             Dim iLargestList As Int16 = iQualTeach
@@ -65,6 +65,10 @@ Partial Public Class fMain
             Else
                 dtEd = dsTo.Tables("temp_EdQual").DefaultView.ToTable(True, "EdID")
             End If
+            dtEd.Merge(dsTo.Tables("temp_EdQual").DefaultView.ToTable(True, "EdID"))
+            dtEd.Merge(dsTo.Tables("temp_EdNotQual").DefaultView.ToTable(True, "EdID"))
+            dtEd = dtEd.DefaultView.ToTable(True, "EdID")
+            iLargestList = dtEd.Rows.Count
 
             For i As Int16 = 0 To iLargestList - 1
                 Dim iEdID As Int16 = dtEd.Rows(i).Item("EdID")
@@ -119,7 +123,7 @@ Partial Public Class fMain
     Public Sub SaveEducatorSubjects()
         Dim sUpdate As String
         For Each dgrow As DataGridViewRow In dgNotQualified.Rows
-            If (dgrow.Cells("nQualifiedSubjCode").ToString.Length > 1) Then
+            If (Convert.ToString(dgrow.Cells("nQualifiedSubjCode").Value).Length > 1) Then
                 ' The key values follow the field order EDID, SubjectCD, Qualified. The trailing 0
                 ' limits the update to the not-qualified record, the only one that carries a
                 ' duration.
@@ -148,7 +152,7 @@ Partial Public Class fMain
         LoadTableCond(dsTo, "tbl_Development", "NatEmis|DataYear", sPK)
         If dsTo.Tables("tbl_Development").Rows.Count > 0 Then
             With dsTo.Tables("tbl_Development").Rows(0)
-                tbNrDeveloments.Text = .Item("NRInvolved")
+                tbNrDeveloments.Text = dbVal(.Item("NRInvolved"))
             End With
         End If
     End Sub
@@ -202,14 +206,17 @@ Partial Public Class fMain
             Next
         Catch ex As Exception
             ' Rows inserted before a duplicate stay saved, because the delete above has already
-            ' run. Only the duplicate error shows a message.
+            ' run. The duplicate error shows its own message.
             If ex.Message.Contains("duplicate values") Then
                 System.Windows.Forms.MessageBox.Show("Unable To save this Page due To duplicate qualifications. Please remove the duplicate row And add the Number Of staff together.", "Duplicates detected", MessageBoxButtons.OK)
+            Else
+                System.Windows.Forms.MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK)
             End If
         End Try
     End Sub
     Private Sub LoadStaffAttendance()
         LoadTableCond(dsTo, "tbl_StaffAttendance", "NatEmis|DataYear", sPK)
+        If dsTo.Tables("tbl_StaffAttendance").Rows.Count = 0 Then Return
         With dsTo.Tables("tbl_StaffAttendance").Rows(0)
             tbEdAttendance.Text = dbVal(.Item("EducatorAttendance"))
             tbNEDAttendance.Text = dbVal(.Item("StaffAttendance"))
