@@ -381,11 +381,11 @@ Partial Public Class fMain
 
     Private Sub WorkOutTotal(ByRef tb As TextBox, sVal1 As String, sVal2 As String)
 
-        Dim iVal1, iVal2 As Int16
+        Dim iVal1, iVal2 As Integer
         Integer.TryParse(sVal1, iVal1)
         Integer.TryParse(sVal2, iVal2)
-        ' Blank or non-numeric text counts as 0. Both values and their sum are Int16, so
-        ' anything past 32767 raises an overflow.
+        ' Blank or non-numeric text counts as 0. Both values and their sum are Integer, so
+        ' a sum past the Integer range raises an overflow.
         tb.Text = (iVal1 + iVal2).ToString
 
     End Sub
