@@ -43,9 +43,17 @@ Partial Public Class fMain
 
     Private Sub bSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bSave.Click
         Try
-            ' Any exception from Open is discarded, so the save below always runs.
+            ' A connection left open is used as it is. If Open fails, the user is told why and
+            ' nothing is saved.
             cnnTo.Open()
         Catch ex As Exception
+            If cnnTo.State <> ConnectionState.Open Then
+                MessageBox.Show("WARNING!!!!" & Environment.NewLine & Environment.NewLine & _
+                                "Unable to open the database! No information was saved." & Environment.NewLine & _
+                                "The error message is: " & ex.Message _
+                                , "Error Saving", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                Return
+            End If
         End Try
 
         Try
@@ -202,6 +210,7 @@ Partial Public Class fMain
         PrintD.Document = Me.PrintDocument1
         If PrintD.ShowDialog() = DialogResult.OK Then
             ' Print raises PrintDocument1_PrintPage once per page until HasMorePages is False.
+            c = 0
             PrintDocument1.Print()
         End If
 
