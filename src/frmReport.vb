@@ -277,4 +277,13 @@ Public Class frmReport
         crViewer.ReportSource = rptSurvey
     End Sub
 
+    Private Sub frmReport_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        crViewer.ReportSource = Nothing
+        If rptSurvey IsNot Nothing Then
+            rptSurvey.Close()
+            rptSurvey.Dispose()
+            rptSurvey = Nothing
+        End If
+    End Sub
+
 End Class
