@@ -121,7 +121,7 @@ Module modProc
             Vals = Vals.Substring(Vals.IndexOf("|") + 1)
         Loop
         cmdTo.CommandText = SQL
-        Return CShort(cmdTo.ExecuteNonQuery)
+        Return CInt(cmdTo.ExecuteNonQuery)
     End Function
     Public Function dbVal(ByVal dbValue As Object) As Object
         Dim sWhat As String
