@@ -251,8 +251,8 @@ Partial Public Class fMain
         Dim drTo As DataRow
 
         LoadTableCond(dsTo, "tbl_Discipline", "NatEmis|DataYear", sPK)
+        If dsTo.Tables("tbl_Discipline").Rows.Count = 0 Then Return
 
-        ' Unlike LoadSocial, there is no row-count check, so a missing discipline row throws here.
         drTo = dsTo.Tables("tbl_Discipline").Rows(0) 'pick the first record
         tbIncidentsNr.Text = dbVal(drTo("IncidentsNr"))
         tbActionsNr.Text = dbVal(drTo("ActionsNr"))
