@@ -105,6 +105,15 @@ Namespace Tests
             CheckEqual("", String.Join(" / ", Modal.Boxes), "message boxes")
         End Sub
 
+        Public Sub TestSectionThatFailsLeavesTheRestOfExportAndWindow()
+            Dim iFETGood As Integer = -1
+            UseMenu({"bGenInfo"}, Sub(m) iFETGood = m.dgFETGood.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow),
+                    "DROP TABLE DisciplinaryRecords; DROP TABLE StaffAbsenteeStatistics")
+            CheckEqual("School Discipline|Staff Attendance", String.Join("|", Modal.Boxes.Select(Function(s) s.Substring(0, s.IndexOf(":")))), "a box for each failed section")
+            Check(Query(ExportTests.ReportFile, "SELECT * FROM tbl_SubjectsOffered").Rows.Count > 0, "the last section ran")
+            CheckEqual(1, iFETGood, "FET good subjects, loaded after discipline and staff attendance")
+        End Sub
+
         Public Sub TestNumberBoxesRefuseBadNumbers()
             Dim results As New List(Of String)
             UseMenu({"bForeword"}, Sub(m)

@@ -92,6 +92,14 @@ Namespace Tests
             CheckEqual("1|70|100|0", String.Join("|", Query(ReportFile, "SELECT CategorySubjectID, Score, LearnersAbove, LearnersBelow FROM tbl_AcademicPerformance WHERE GradeID = 3").Rows(0).ItemArray), "academic performance")
         End Sub
 
+        Public Sub TestExportOfAnUnknownProvinceKeepsTheGeneralInfo()
+            StartOnSams()
+            RunSql("SASAMS.mdb", "UPDATE General_Info SET ProvincialDep = ''")
+            fExportScreen.bExport.PerformClick()
+            CheckEqual("", String.Join(" / ", Modal.Boxes), "message boxes")
+            CheckEqual("0|2026|Test School", String.Join("|", Query(ReportFile, "SELECT ProvinceCd, DataYear, SchoolName FROM tbl_GeneralInfo").Rows(0).ItemArray), "general info")
+        End Sub
+
         Public Sub TestContinueBeforeExportRefuses()
             Dim bMenu As Boolean = False
             StartOnSams()
