@@ -828,7 +828,7 @@ Label1:
                 While dr.Read
                     EdName = dr.Item("EdName")
                     Fields = "NatEMIS|DataYear|TeacherName|Qualified|SubjectCD|EDID"
-                    values = sPK & "|" & EdName & "|" & CType(1, String) & "|" & dr.Item("Code") & "|" & sArrEducQP(i)
+                    values = sPK & "|" & EdName & "|1|" & dr.Item("Code") & "|" & sArrEducQP(i)
                     If DoUpdate("tbl_EducatorSubjectQualification", Fields, values, "NatEmis|DataYear|SubjectCD|EDID", sPK & "|" & dr.Item("Code") & "|" & sArrEducQP(i)) = 0 Then
                         DoInsert("tbl_EducatorSubjectQualification", Fields, values)
                     End If
@@ -850,7 +850,7 @@ Label1:
                 While dr.Read
                     EdName = dr.Item("EdName")
                     Fields = "NatEMIS|DataYear|TeacherName|Qualified|SubjectCD|EDID"
-                    values = sPK & "|" & EdName & "|" & CType(0, String) & "|" & dr.Item("Code") & "|" & sArrEducQP(i)
+                    values = sPK & "|" & EdName & "|0|" & dr.Item("Code") & "|" & sArrEducQP(i)
                     If DoUpdate("tbl_EducatorSubjectQualification", Fields, values, "NatEmis|DataYear|SubjectCD|EDID", sPK & "|" & dr.Item("Code") & "|" & sArrEducQP(i)) = 0 Then
                         DoInsert("tbl_EducatorSubjectQualification", Fields, values)
                     End If
