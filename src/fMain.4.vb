@@ -55,22 +55,11 @@ Partial Public Class fMain
 
             ' The distinct EdIDs of both lists together drive the loop. Each list is matched to
             ' each teacher by EDID.
-            Dim iQualTeach As Int16 = dsTo.Tables("temp_EdQual").DefaultView.ToTable(True, "EdID").Rows.Count
-            Dim iNotQualTeach As Int16 = dsTo.Tables("temp_EdNotQual").DefaultView.ToTable(True, "EdID").Rows.Count
-            Dim iLargestList As Int16 = iQualTeach
-            Dim dtEd As DataTable
-            If iNotQualTeach > iLargestList Then
-                iLargestList = iNotQualTeach
-                dtEd = dsTo.Tables("temp_EdNotQual").DefaultView.ToTable(True, "EdID")
-            Else
-                dtEd = dsTo.Tables("temp_EdQual").DefaultView.ToTable(True, "EdID")
-            End If
+            Dim dtEd As DataTable = dsTo.Tables("temp_EdNotQual").DefaultView.ToTable(True, "EdID")
             dtEd.Merge(dsTo.Tables("temp_EdQual").DefaultView.ToTable(True, "EdID"))
-            dtEd.Merge(dsTo.Tables("temp_EdNotQual").DefaultView.ToTable(True, "EdID"))
             dtEd = dtEd.DefaultView.ToTable(True, "EdID")
-            iLargestList = dtEd.Rows.Count
 
-            For i As Int16 = 0 To iLargestList - 1
+            For i As Int16 = 0 To dtEd.Rows.Count - 1
                 Dim iEdID As Int16 = dtEd.Rows(i).Item("EdID")
                 Dim MasterRow() As DataRow = dsTo.Tables("temp_EdQual").Select("EDID =" & iEdID)
                 Dim LesserRows() As DataRow = dsTo.Tables("temp_EdNotQual").Select("EDID =" & iEdID)
