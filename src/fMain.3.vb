@@ -194,7 +194,8 @@ Partial Public Class fMain
         End If
         If radFeesYes.Checked = True Then
             sWhere = sWhere & 1 & "|"
-        ElseIf radFeesNo.Checked = True Then
+        Else
+            ' With neither button chosen, 0 (No) is written, the column's default.
             sWhere = sWhere & 0 & "|"
         End If
         sWhere &= txtGPS.Text

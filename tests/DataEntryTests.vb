@@ -55,12 +55,17 @@ Namespace Tests
         End Sub
 
         Public Sub TestSaveAndNextWriteTheTabBack()
-            Dim sTabAfterNext As String = Nothing
+            Dim sTabAfterNext As String = Nothing, sNoFees As String = Nothing
             UseMenu({"bForeword"}, Sub(m)
                                        m.txtForeIntro.Text = "Our year"
                                        m.txtForeProgress.Text = "Goals met"
                                        m.bSave.PerformClick()
                                        m.TcMain.SelectedTab = m.tpGeneral
+                                       ' With neither fees button checked, the GPS still goes to GPS.
+                                       m.radFeesNo.Checked = False
+                                       m.txtGPS.Text = "-23.9 29.4"
+                                       m.bSave.PerformClick()
+                                       sNoFees = String.Join("|", Query(ExportTests.ReportFile, "SELECT Fees <> 0, GPS FROM tbl_GeneralInfo").Rows(0).ItemArray)
                                        m.tbMunic.Text = "Capricorn"
                                        m.radFeesYes.Checked = True
                                        m.bSave.PerformClick()
@@ -70,6 +75,7 @@ Namespace Tests
                                        sTabAfterNext = m.TcMain.SelectedTab.Name
                                    End Sub)
             CheckEqual("Our year|Goals met", String.Join("|", Query(ExportTests.ReportFile, "SELECT Introduction, Progress FROM tbl_Foreword WHERE DataYear = 2026").Rows(0).ItemArray), "foreword")
+            CheckEqual("0|-23.9 29.4", sNoFees, "general information without fees")
             CheckEqual("Capricorn|1", String.Join("|", Query(ExportTests.ReportFile, "SELECT Municipality, Fees <> 0 FROM tbl_GeneralInfo").Rows(0).ItemArray), "general information")
             CheckEqual("4", Query(ExportTests.ReportFile, "SELECT HearingsNr FROM tbl_Discipline").Rows(0)(0), "hearings, saved by Next")
             CheckEqual("tbStaffInfo", sTabAfterNext, "tab after Next")
