@@ -1,13 +1,16 @@
 ''' <summary>
 ''' Draws a DataGridView onto printed pages, one page a call, its header row first on every page.
-''' DrawDataGridView returns True while rows are left for another page.
+''' DrawDataGridView returns True while rows are left for another page. A centred grid stands in
+''' the middle of the page's width; otherwise it starts at the left margin.
 ''' </summary>
 Public Class DataGridViewPrinter
     Private ReadOnly dgvToPrint As DataGridView
+    Private ReadOnly bCenterOnPage As Boolean
     Private iNextRow As Integer
 
-    Public Sub New(ByVal dgv As DataGridView)
+    Public Sub New(ByVal dgv As DataGridView, ByVal bCenter As Boolean)
         dgvToPrint = dgv
+        bCenterOnPage = bCenter
     End Sub
 
     Public Function DrawDataGridView(ByVal g As Graphics) As Boolean
@@ -32,6 +35,7 @@ Public Class DataGridViewPrinter
     ' Nothing for the row draws the column headers.
     Private Sub DrawRow(ByVal g As Graphics, ByVal fnt As Font, ByVal y As Single, ByVal dgvRow As DataGridViewRow)
         Dim x As Single = 40
+        If bCenterOnPage Then x = (g.VisibleClipBounds.Width - dgvToPrint.Columns.GetColumnsWidth(DataGridViewElementStates.Visible)) / 2
         For Each col As DataGridViewColumn In dgvToPrint.Columns
             If col.Visible Then
                 Dim sText As String = If(dgvRow Is Nothing, col.HeaderText, Convert.ToString(dgvRow.Cells(col.Index).FormattedValue))

@@ -272,6 +272,10 @@ Partial Public Class fMain
     Private Function SetupThePrinting() As Boolean
         ' This method show the print dialg for the printer  
         ' and setup margins
+        ' The grid printed is the first one on the chosen tab page; a page with none has nothing
+        ' to print.
+        Dim dgvToPrint As DataGridView = TcMain.SelectedTab.Controls.OfType(Of DataGridView)().FirstOrDefault()
+        If dgvToPrint Is Nothing Then Return False
 
         Dim MyPrintDialog As PrintDialog = New PrintDialog
         MyPrintDialog.AllowCurrentPage = False
@@ -298,9 +302,10 @@ Partial Public Class fMain
         MyPrintDocument.DefaultPageSettings.Margins.Bottom = 40
         MyPrintDocument.DefaultPageSettings.Margins.Right = 40
 
-        MessageBox.Show("Do you want the report to be centered on the page", _
+        MyDatagridViewPrinter = New DataGridViewPrinter(dgvToPrint, _
+                        MessageBox.Show("Do you want the report to be centered on the page", _
                         "InvoiceManager - Center on Page", _
-                        MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                        MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes)
 
 
         Return True
